@@ -16,6 +16,14 @@ Partial Friend NotInheritable Class Settings
             Return defaultInstance
         End Get
     End Property
+
+    <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+     Global.System.Configuration.DefaultSettingValueAttribute("Host=127.0.0.1;Database=gridtest;Username=gridtest;Password=gridtest")> _
+    Public ReadOnly Property ConnectionString() As String
+        Get
+            Return CType(Me("ConnectionString"), String)
+        End Get
+    End Property
 End Class
 End Namespace
 

@@ -20,7 +20,7 @@ Public Class StandardForm
     Private Sub GridCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
         Dim column = TryCast(DirectCast(sender, DataGridView).Columns(e.ColumnIndex), DataGridViewComboBoxColumn)
         Dim source = TryCast(column?.DataSource, BindingSource)
-        If source Is Nothing OrElse e.Value Is Nothing OrElse source.Count = 0 Then Return
+        If source Is Nothing OrElse e.Value Is Nothing Then Return
         Dim index = source.Find(column.ValueMember, e.Value)
         If index < 0 Then Return
         e.Value = source.GetItemProperties(Nothing)(column.DisplayMember).GetValue(source(index))

@@ -26,7 +26,7 @@ Partial Class Form1
         Me.CustomersBO2 = New GridTest.CustomersBO(Me.components)
         Me.BBSGrid = New MicroFour.StrataFrame.Business.BusinessBindingSource(Me.components)
         Me.CustomersBO1 = New GridTest.CustomersBO(Me.components)
-        Me.CustpkDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
+        Me.CustpkDataGridViewComboBoxColumn = New System.Windows.Forms.DataGridViewComboBoxColumn()
         Me.CustCompanyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CustPrefixDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CustFirstNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -53,7 +53,7 @@ Partial Class Form1
         '
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustpkDataGridViewTextBoxColumn, Me.CustCompanyDataGridViewTextBoxColumn, Me.CustPrefixDataGridViewTextBoxColumn, Me.CustFirstNameDataGridViewTextBoxColumn, Me.CustMiddleNameDataGridViewTextBoxColumn, Me.CustLastNameDataGridViewTextBoxColumn, Me.CustSuffixDataGridViewTextBoxColumn, Me.CustAddress1DataGridViewTextBoxColumn, Me.CustAddress2DataGridViewTextBoxColumn, Me.CustCityDataGridViewTextBoxColumn, Me.CustStateDataGridViewTextBoxColumn, Me.CustPostalDataGridViewTextBoxColumn, Me.CustCountryDataGridViewTextBoxColumn, Me.CustEmailDataGridViewTextBoxColumn, Me.CustPhoneDayDataGridViewTextBoxColumn, Me.CustPhoneDayTypeDataGridViewTextBoxColumn, Me.CustPhoneNightDataGridViewTextBoxColumn, Me.CustPhoneNightTypeDataGridViewTextBoxColumn, Me.CustCreatedDataGridViewTextBoxColumn, Me.CustVersionDataGridViewTextBoxColumn})
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustpkDataGridViewComboBoxColumn, Me.CustCompanyDataGridViewTextBoxColumn, Me.CustPrefixDataGridViewTextBoxColumn, Me.CustFirstNameDataGridViewTextBoxColumn, Me.CustMiddleNameDataGridViewTextBoxColumn, Me.CustLastNameDataGridViewTextBoxColumn, Me.CustSuffixDataGridViewTextBoxColumn, Me.CustAddress1DataGridViewTextBoxColumn, Me.CustAddress2DataGridViewTextBoxColumn, Me.CustCityDataGridViewTextBoxColumn, Me.CustStateDataGridViewTextBoxColumn, Me.CustPostalDataGridViewTextBoxColumn, Me.CustCountryDataGridViewTextBoxColumn, Me.CustEmailDataGridViewTextBoxColumn, Me.CustPhoneDayDataGridViewTextBoxColumn, Me.CustPhoneDayTypeDataGridViewTextBoxColumn, Me.CustPhoneNightDataGridViewTextBoxColumn, Me.CustPhoneNightTypeDataGridViewTextBoxColumn, Me.CustCreatedDataGridViewTextBoxColumn, Me.CustVersionDataGridViewTextBoxColumn})
         Me.DataGridView1.DataSource = Me.BBSGrid
         Me.DataGridView1.Location = New System.Drawing.Point(12, 12)
         Me.DataGridView1.Name = "DataGridView1"
@@ -80,16 +80,16 @@ Partial Class Form1
         Me.CustomersBO1.ParentContainer = Me
         Me.CustomersBO1.SynchronizingObject = Me
         '
-        'CustpkDataGridViewTextBoxColumn
+        'CustpkDataGridViewComboBoxColumn
         '
-        Me.CustpkDataGridViewTextBoxColumn.DataPropertyName = "cust_pk"
-        Me.CustpkDataGridViewTextBoxColumn.DataSource = Me.BBSCombo
-        Me.CustpkDataGridViewTextBoxColumn.DisplayMember = "cust_LastName"
-        Me.CustpkDataGridViewTextBoxColumn.HeaderText = "cust_pk"
-        Me.CustpkDataGridViewTextBoxColumn.Name = "CustpkDataGridViewTextBoxColumn"
-        Me.CustpkDataGridViewTextBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.CustpkDataGridViewTextBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
-        Me.CustpkDataGridViewTextBoxColumn.ValueMember = "cust_pk"
+        Me.CustpkDataGridViewComboBoxColumn.DataPropertyName = "cust_pk"
+        Me.CustpkDataGridViewComboBoxColumn.DataSource = Me.BBSCombo
+        Me.CustpkDataGridViewComboBoxColumn.DisplayMember = "cust_LastName"
+        Me.CustpkDataGridViewComboBoxColumn.HeaderText = "cust_pk"
+        Me.CustpkDataGridViewComboBoxColumn.Name = "CustpkDataGridViewComboBoxColumn"
+        Me.CustpkDataGridViewComboBoxColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.CustpkDataGridViewComboBoxColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.CustpkDataGridViewComboBoxColumn.ValueMember = "cust_pk"
         '
         'CustCompanyDataGridViewTextBoxColumn
         '
@@ -223,7 +223,7 @@ Partial Class Form1
     Friend WithEvents BBSGrid As MicroFour.StrataFrame.Business.BusinessBindingSource
     Friend WithEvents CustomersBO2 As GridTest.CustomersBO
     Friend WithEvents BBSCombo As MicroFour.StrataFrame.Business.BusinessBindingSource
-    Friend WithEvents CustpkDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents CustpkDataGridViewComboBoxColumn As System.Windows.Forms.DataGridViewComboBoxColumn
     Friend WithEvents CustCompanyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustPrefixDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CustFirstNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
